@@ -7,17 +7,12 @@ Public Class FrmMainTests
         Return form.Controls.Find(name, True)(0)
     End Function
 
-    Private Shared Function Pick(form As Form, classIndex As Integer, weaponIndex As Integer) As Form
-        CType(Box(form, "cmbClass"), ComboBox).SelectedIndex = classIndex
-        CType(Box(form, "cmbWeapon"), ComboBox).SelectedIndex = weaponIndex
-        Return form
-    End Function
-
     ''' <summary>Shows the form, makes both choices, fills the named boxes and presses calculate.</summary>
     Private Shared Function Calculate(classIndex As Integer, weaponIndex As Integer, ParamArray entries As String()) As Form
         Dim form As New frmMain()
         form.Show()
-        Pick(form, classIndex, weaponIndex)
+        CType(Box(form, "cmbClass"), ComboBox).SelectedIndex = classIndex
+        CType(Box(form, "cmbWeapon"), ComboBox).SelectedIndex = weaponIndex
         For i As Integer = 0 To entries.Length - 1 Step 2
             Box(form, entries(i)).Text = entries(i + 1)
         Next

@@ -20,7 +20,11 @@ Public Class FrmMainTests
         Return form
     End Function
 
-    Private Shared ReadOnly Locked As String() = {"Panel1", "grpMain", "txtBasic", "Label29", "GroupBox1", "btnCalc"}
+    Private Shared Sub AssertInputsEnabled(form As Form, enabled As Boolean)
+        For Each name As String In {"Panel1", "grpMain", "txtBasic", "Label29", "GroupBox1", "btnCalc"}
+            Assert.True(Box(form, name).Enabled = enabled, name)
+        Next
+    End Sub
 
     <Fact>
     Public Sub StartShowsTheListsWithTheInputsLocked()
@@ -29,9 +33,7 @@ Public Class FrmMainTests
             Assert.Equal("메이플 스탯공 계산기 - telnolor", form.Text)
             Assert.Equal(7, CType(Box(form, "cmbClass"), ComboBox).Items.Count)
             Assert.Equal(10, CType(Box(form, "cmbWeapon"), ComboBox).Items.Count)
-            For Each name As String In Locked
-                Assert.False(Box(form, name).Enabled, name)
-            Next
+            AssertInputsEnabled(form, False)
         End Using
     End Sub
 
@@ -44,13 +46,9 @@ Public Class FrmMainTests
             Dim first As ComboBox = Box(form, If(classFirst, "cmbClass", "cmbWeapon"))
             Dim second As ComboBox = Box(form, If(classFirst, "cmbWeapon", "cmbClass"))
             first.SelectedIndex = 1
-            For Each name As String In Locked
-                Assert.False(Box(form, name).Enabled, name)
-            Next
+            AssertInputsEnabled(form, False)
             second.SelectedIndex = 1
-            For Each name As String In Locked
-                Assert.True(Box(form, name).Enabled, name)
-            Next
+            AssertInputsEnabled(form, True)
         End Using
     End Sub
 

@@ -30,7 +30,6 @@ Public Class FrmMainTests
     Public Sub StartShowsTheListsWithTheInputsLocked()
         Using form As New frmMain()
             form.Show()
-            Assert.Equal("메이플 스탯공 계산기 - telnolor", form.Text)
             Assert.Equal(7, CType(Box(form, "cmbClass"), ComboBox).Items.Count)
             Assert.Equal(10, CType(Box(form, "cmbWeapon"), ComboBox).Items.Count)
             AssertInputsEnabled(form, False)

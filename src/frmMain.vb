@@ -90,9 +90,9 @@ Public Class frmMain
     Private Function CalcDamage(ByVal Weapon As Single, ByVal MStat As Integer, ByVal SStat As Integer, ByVal Damage As Integer, ByVal Basic As Integer) As Integer()
         ' 4 * MStat + SStat is scaled by the weapon and the damage percent, and Int drops the
         ' fraction. For example, 1.2 * (4*1300 + 200) * 1.1 gives 7128, and Basic 60 then gives a
-        ' minimum of Int(4276.8) = 4276.
-        Dim StatDmg As Integer = Int(Weapon * (4 * MStat + SStat) * (Damage / 100))
-        Dim MinDmg As Integer = Int(StatDmg * (Basic / 100))
+        ' minimum of Int(4276.8) = 4276. Decimal keeps whole products whole, such as 1.3 * 180 = 234.
+        Dim StatDmg As Integer = Int(CDec(Weapon) * (4 * MStat + SStat) * (Damage / 100D))
+        Dim MinDmg As Integer = Int(StatDmg * (Basic / 100D))
         Dim ReturnValue(1) As Integer
         ReturnValue(0) = MinDmg
         ReturnValue(1) = StatDmg

@@ -118,6 +118,16 @@ Public Class FrmMainTests
         End Using
     End Sub
 
+    ' 1.3 * 4 * 45 = 234 and 29 percent of 100 = 29 are whole, so no binary rounding may drop them to 233 and 28.
+    <Theory>
+    <InlineData(4, "45", "", "58 ~ 234")>
+    <InlineData(3, "25", "4", "29 ~ 100")>
+    Public Sub WholeResultsKeepTheirLastUnit(weaponIndex As Integer, mainStat As String, mastery As String, range As String)
+        Using form As Form = Calculate(2, weaponIndex, "txtMS", mainStat, "txt6WP1", "100", "txtBasic", mastery)
+            Assert.Equal(range, Box(form, "lblDmg").Text)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub EmptyAndNonNumericBoxesCountAsZero()
         Using form As Form = Calculate(2, 3, "txtMS", "2000", "txtSS", "abc", "txt6WP1", "150")
